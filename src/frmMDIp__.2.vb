@@ -685,7 +685,7 @@ Partial Public Class frmMDIpää
             Valmis = True
 
             'Viitenumero tietokenttään:
-            txtViitenro.Text = Viitenumero.Laske(txtLaskunumero.Text)
+            txtViitenro.Text = Viitenumero.Tarkista(txtLaskunumero.Text)
 
         Catch exc As Exception
             MessageBox.Show(exc.Message(), "cheValmisLaskutettavaksi_CheckedChanged")
