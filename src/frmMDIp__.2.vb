@@ -405,8 +405,10 @@ Partial Public Class frmMDIpää
         End Try
     End Sub
 
-    Private Sub tabErittely_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabTyoErittely.Enter
-
+    ' Runs when the tab is chosen: Mono raises a tab page's Enter on every focus move inside the
+    ' page, which would lock the fields that Lisää/Tallenna has just opened.
+    Private Sub tabErittely_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        If TabControl1.SelectedTab IsNot tabTyoErittely Then Exit Sub
         txtSelite.Enabled = False
         txtMäärä.Enabled = False
         txtAHinta.Enabled = False

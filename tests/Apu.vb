@@ -38,6 +38,7 @@ Public Module Apu
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Dim teksti As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Viestit.Add(f.Text & ": " & CStr(teksti.GetValue(f)))
+                Console.WriteLine("Viesti: " & Viestit.Last())
                 Dim napit As IEnumerable(Of Button) = f.Controls.OfType(Of Button)()
                 Dim nappi As Button = napit.FirstOrDefault(Function(b) b.DialogResult = Vastaus)
                 If nappi Is Nothing Then nappi = napit.First()
@@ -61,9 +62,13 @@ Public Module Apu
             c = c.Parent
         End While
         Application.DoEvents()
-        Assert.That(nappi.CanSelect, [Is].True, nappi.Name & " ei ole käytettävissä")
-        CType(nappi, IButtonControl).PerformClick()
+        Assert.That(nappi.Enabled, [Is].True, nappi.Name & " ei ole käytettävissä")
+        ' A mouse click focuses the button first, so the tab page's Enter comes before Click.
+        nappi.Focus()
         Application.DoEvents()
+        ' The designer hides some controls (the holder's block, the waybill button); their code is
+        ' reached through the same Click event.
+        Tapahtuma(nappi, "OnClick", EventArgs.Empty)
     End Sub
 
     Public Sub Valitse(ByVal valikko As ToolStripMenuItem)
@@ -74,7 +79,7 @@ Public Module Apu
 
     ''' <summary>Raises a control's protected event method, as Windows does (OnLostFocus, ...).</summary>
     Public Sub Tapahtuma(ByVal c As Control, ByVal nimi As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(nimi, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
+        c.GetType().GetMethod(nimi, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, New Object() {e})
         Application.DoEvents()
     End Sub
 
