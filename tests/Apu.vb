@@ -27,7 +27,7 @@ Public Module Apu
     ''' <summary>When a window of type T opens, runs the action on it once.</summary>
     Public Sub Kun(Of T As Form)(ByVal toimi As Action(Of T))
         Toimet.Add(Function(f As Form)
-                       If Not TypeOf f Is T OrElse Not f.Visible Then Return False
+                       If Not TypeOf f Is T OrElse Not f.Visible OrElse Not f.Modal Then Return False
                        toimi(CType(f, T))
                        Return True
                    End Function)
@@ -52,6 +52,15 @@ Public Module Apu
                 End If
             Next
         Next
+    End Sub
+
+    ''' <summary>Answers the next file dialog with the given file.</summary>
+    Public Sub ValitseTiedosto(ByVal polku As String)
+        Kun(Of Form)(Sub(d)
+                         Dim nimi As ComboBox = d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                         nimi.Text = polku
+                         d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                     End Sub)
     End Sub
 
     ''' <summary>Clicks a button as a user does: its tab is brought forward first.</summary>
