@@ -48,8 +48,20 @@ Namespace DataSet1TableAdapters
     Public Class tblAsiakkaatTableAdapter
         Inherits TaulunSovitin
 
+        Public Overridable Function Fill(ByVal dataTable As DataSet1.tblAsiakkaatDataTable) As Integer
+            Return Täytä(dataTable, "SELECT * FROM tblAsiakkaat ORDER BY AsiakkaanNimi")
+        End Function
+
         Public Overridable Function FillByAsiakasnumero(ByVal dataTable As DataSet1.tblAsiakkaatDataTable, ByVal Rivi As Integer) As Integer
             Return Täytä(dataTable, "SELECT * FROM tblAsiakkaat WHERE Rivi = ?", Rivi)
+        End Function
+    End Class
+
+    Public Class taHallintaTableAdapter
+        Inherits TaulunSovitin
+
+        Public Overridable Function Fill(ByVal dataTable As DataSet1.taHallintaDataTable) As Integer
+            Return Täytä(dataTable, "SELECT * FROM taHallinta ORDER BY Laskunumero DESC")
         End Function
     End Class
 

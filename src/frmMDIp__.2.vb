@@ -388,7 +388,7 @@ Partial Public Class frmMDIpää
 
     End Sub
 
-    Private Sub cheALV0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cheALV0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtYhteensä_eur.TextChanged
 
         Dim ALV As Double
         Try
@@ -695,16 +695,16 @@ Partial Public Class frmMDIpää
 
     End Sub
 
-    Private Sub txtYtunnus_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtYtunnus.LostFocus
+    Private Sub txtYtunnus_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtYtunnus.LostFocus, txtHaYtunnus.LostFocus, txtMaYtunnus.LostFocus
 
         'Tarkastetaan Y-tunnus:
         Try
             ' Prefixing "" turns Nothing into an empty string. A blank business ID is accepted
             ' without checking.
-            If "" & Trim(txtYtunnus.Text) <> "" Then
-                If Ytunnus.Tarkista(txtYtunnus.Text) = False Then
+            If "" & Trim(sender.Text) <> "" Then
+                If Ytunnus.Tarkista(sender.Text) = False Then
                     MessageBox.Show("Y-tunnus on virheellinen")
-                    txtYtunnus.Select()
+                    sender.Select()
                     Exit Sub
                 End If
             End If

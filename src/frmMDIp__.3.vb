@@ -224,7 +224,7 @@ Partial Public Class frmMDIpää
         End Try
     End Sub
 
-    Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
+    Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click, TallennaToolStripMenuItem.Click
         ' Only existing invoices are saved from the toolbar. A new invoice has to be saved with
         ' btnTallennaLasku.
         If Lasku.LaskuRivi > 0 Then
@@ -238,11 +238,11 @@ Partial Public Class frmMDIpää
 
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeneErittely.Click
         TabControl1.SelectedTab = tabTyoErittely
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeneLaskutus.Click
         TabControl1.SelectedTab = tabLaskutus
     End Sub
 
@@ -417,7 +417,7 @@ Partial Public Class frmMDIpää
 
     End Sub
 
-    Private Sub txtOsaNimike_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtOsaNimike_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAsiakasviite.KeyPress, txtLisätiedot.KeyPress, txtMaNimi.KeyPress, txtMaOsoite.KeyPress, txtMaPtp.KeyPress
         TekstitIsolla(sender, e)
 
     End Sub
@@ -658,6 +658,64 @@ Partial Public Class frmMDIpää
         Finally
             Cursor.Current = Cursors.Default
         End Try
+    End Sub
+
+    'Muokkaa avaa roolin kentät, Tallenna tallentaa roolin asiakkaan ja suojaa kentät:
+    Private Sub btnMuutaTallenna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMuutaTallennaOM.Click, btnMuutaTallennaHA.Click, btnMuutaTallennaMA.Click
+        Dim nappi As Button = CType(sender, Button)
+        Dim kentät() As TextBox
+        Dim haku() As Button
+        Try
+            If nappi Is btnMuutaTallennaOM Then
+                AsiakasLaji = "Omistaja"
+                kentät = {txtAsiakkaanNimi, txtLaskutusosoite, txtPostinumero, txtPostitoimipaikka, txtPuhelin, txtGSM, txtSähköpostiosoite, txtYtunnus}
+                haku = {btnHaeAsiakas, btnUusiAsiakas}
+            ElseIf nappi Is btnMuutaTallennaHA Then
+                AsiakasLaji = "Haltija"
+                kentät = {txtHaNimi, txtHaOsoite, txtHaPostinumero, txtHaPtp, txtHaPuhelin, txtHaGsm, txtHaSähköposti, txtHaYtunnus}
+                haku = {btnHaeHa, btnUusiHa}
+            Else
+                AsiakasLaji = "Maksaja"
+                kentät = {txtMaNimi, txtMaOsoite, txtMaPostinumero, txtMaPtp, txtMaPuhelin, txtMaGsm, txtMaSähköposti, txtMaYtunnus}
+                haku = {btnHaeMa, btnUusiMa}
+            End If
+
+            If nappi.Text = "Muokkaa" Then
+                For Each kenttä As TextBox In kentät
+                    kenttä.Enabled = True
+                Next
+                nappi.Text = "Tallenna"
+                kentät(0).Select()
+            Else
+                Select Case AsiakasLaji
+                    Case "Omistaja" : TallennaAsiakas(OmNro.ToString)
+                    Case "Haltija" : TallennaAsiakas(HaNro.ToString)
+                    Case "Maksaja" : TallennaAsiakas(MaNro.ToString)
+                End Select
+                For Each kenttä As TextBox In kentät
+                    kenttä.Enabled = False
+                Next
+                nappi.Text = "Muokkaa"
+                ' The payer is picked or added only when Muu is chosen.
+                For Each hae As Button In haku
+                    hae.Enabled = AsiakasLaji <> "Maksaja" Or optMuu.Checked
+                Next
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "btnMuutaTallenna_Click")
+        End Try
+    End Sub
+
+    Private Sub cheTyöAlv_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cheTyöAlv.CheckedChanged
+        ' cheALV0 and cheTyöAlv show the same choice; a change here runs cheALV0's handler.
+        If EventsOn Then cheALV0.Checked = cheTyöAlv.Checked
+    End Sub
+
+    'Välilehtien otsikot, valittu punaisella:
+    Private Sub TabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles TabControl1.DrawItem
+        Dim valittu As Boolean = (e.Index = TabControl1.SelectedIndex)
+        e.Graphics.FillRectangle(If(valittu, Brushes.Red, SystemBrushes.Control), e.Bounds)
+        TextRenderer.DrawText(e.Graphics, TabControl1.TabPages(e.Index).Text, e.Font, e.Bounds, If(valittu, Color.White, SystemColors.ControlText))
     End Sub
 
 End Class
