@@ -1627,4 +1627,31 @@ Module Tietokanta
     Private Function Lukuarvo(ByVal strArvo As String) As Double
         Return Double.Parse(Replace(strArvo, ",", "."), NumberStyles.Float, CultureInfo.InvariantCulture)
     End Function
+    ''' <summary>
+    ''' Runs one SQL statement whose ? marks take the given values in order (the registers'
+    ''' additions, changes and deletions).
+    ''' </summary>
+    Sub SuoritaSQL(ByVal strSQL As String, ByVal ParamArray arvot() As Object)
+        Dim cOledbyhteys As New OleDbConnection
+
+        Try
+            cOledbyhteys.ConnectionString = My.Settings.YleisLastuConnectionString
+            cOledbyhteys.Open()
+            Dim cOledbkomento As New OleDbCommand
+            cOledbkomento.CommandTimeout = 600
+            cOledbkomento.CommandText = strSQL
+            For Each arvo As Object In arvot
+                cOledbkomento.Parameters.AddWithValue("@" & cOledbkomento.Parameters.Count, arvo)
+            Next
+            cOledbkomento.Connection = cOledbyhteys
+            cOledbkomento.ExecuteNonQuery()
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Virhe_SuoritaSQL")
+        Finally
+            If cOledbyhteys.State = ConnectionState.Open Then
+                cOledbyhteys.Close()
+            End If
+        End Try
+    End Sub
 End Module

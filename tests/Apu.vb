@@ -28,7 +28,9 @@ Public Module Apu
     Public Sub Kun(Of T As Form)(ByVal toimi As Action(Of T))
         Toimet.Add(Function(f As Form)
                        If Not TypeOf f Is T OrElse Not f.Visible OrElse Not f.Modal Then Return False
-                       toimi(CType(f, T))
+                       ' Posted, not run inside Tick, so the timer still answers the message boxes
+                       ' that the action opens.
+                       f.BeginInvoke(Sub() toimi(CType(f, T)))
                        Return True
                    End Function)
     End Sub

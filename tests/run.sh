@@ -9,7 +9,7 @@ Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
 xvfb=$!
 sleep 1
 HOME=$koti XDG_CONFIG_HOME=$koti/config DISPLAY=:97 MONO_IOMAP=all LANG=fi_FI.UTF-8 LC_ALL=fi_FI.UTF-8 \
-  mono bin/Debug/runner/nunit3-console.exe bin/Debug/YleisLastu.Tests.dll --inprocess --noresult --work="$koti" > "$koti/tulos.txt" 2>&1
+  timeout 1500 mono bin/Debug/runner/nunit3-console.exe bin/Debug/YleisLastu.Tests.dll --inprocess --noresult --work="$koti" > "$koti/tulos.txt" 2>&1
 koodi=$?
 kill $xvfb 2>/dev/null
 cat "$koti/tulos.txt"
