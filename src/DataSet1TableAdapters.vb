@@ -63,6 +63,11 @@ Namespace DataSet1TableAdapters
         Public Overridable Function Fill(ByVal dataTable As DataSet1.taHallintaDataTable) As Integer
             Return Täytä(dataTable, "SELECT * FROM taHallinta ORDER BY Laskunumero DESC")
         End Function
+
+        ''' <summary>The invoices dated in the given month.</summary>
+        Public Overridable Function FillByKuukausi(ByVal dataTable As DataSet1.taHallintaDataTable, ByVal Kuu As Integer, ByVal Vuosi As Integer) As Integer
+            Return Täytä(dataTable, "SELECT * FROM taHallinta WHERE CAST(strftime('%m', Laskunpvm) AS INTEGER) = ? AND CAST(strftime('%Y', Laskunpvm) AS INTEGER) = ? ORDER BY Laskunumero", Kuu, Vuosi)
+        End Function
     End Class
 
     Public Class qryMyyntiraporttiTableAdapter

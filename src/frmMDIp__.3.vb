@@ -718,4 +718,81 @@ Partial Public Class frmMDIpää
         TextRenderer.DrawText(e.Graphics, TabControl1.TabPages(e.Index).Text, e.Font, e.Bounds, If(valittu, Color.White, SystemColors.ControlText))
     End Sub
 
+    'Apuohjelmat -> Kopioi tiedot vanhasta -> Asiakasrekisteri
+    Private Sub AsiakasrekisteriToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AsiakasrekisteriToolStripMenuItem1.Click
+        Dim vanha As New OleDbConnection
+        Dim lkm As Integer = 0
+
+        Try
+            OpenFileDialog1.Title = "Vanha YleisLastu-tietokanta"
+            OpenFileDialog1.FileName = "YleisLastu.lda"
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+
+            vanha.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & OpenFileDialog1.FileName
+            vanha.Open()
+            Dim cmd As New OleDbCommand("SELECT AsiakkaanNimi, Laskutusosoite, Postinumero, Postitoimipaikka, Puhelin, GSM, Sähköpostiosoite, Ytunnus FROM tblAsiakkaat ORDER BY Rivi", vanha)
+            Dim dtr As OleDbDataReader = cmd.ExecuteReader()
+            While dtr.Read()
+                Dim arvot(7) As Object
+                dtr.GetValues(arvot)
+                SuoritaSQL("INSERT INTO tblAsiakkaat (AsiakkaanNimi, Laskutusosoite, Postinumero, Postitoimipaikka, Puhelin, GSM, Sähköpostiosoite, Ytunnus) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", arvot)
+                lkm += 1
+            End While
+            dtr.Close()
+            MsgBox(lkm & " asiakasta kopioitu", , "Kopioi tiedot vanhasta")
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Virhe_KopioiAsiakasrekisteri")
+        Finally
+            If vanha.State = ConnectionState.Open Then
+                vanha.Close()
+            End If
+        End Try
+    End Sub
+
+    'Apuohjelmat -> Vie laskujen tiedot tiedostoon
+    Private Sub VieTiedotCSVToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VieTiedotCSVToolStripMenuItem.Click
+        Try
+            CSVkuu = InputBox("Kuukausi (1-12):", "Vie laskujen tiedot", Month(Today).ToString)
+            If CSVkuu = "" Then Exit Sub
+            CSVvuosi = InputBox("Vuosi:", "Vie laskujen tiedot", Year(Today).ToString)
+            If CSVvuosi = "" Then Exit Sub
+
+            SaveFileDialog1.Title = "Vie laskujen tiedot"
+            SaveFileDialog1.InitialDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
+            SaveFileDialog1.FileName = "Laskut_" & CSVkuu & "_" & CSVvuosi & ".csv"
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+            CSVpolku = SaveFileDialog1.FileName
+
+            Dim laskut As New DataSet1.taHallintaDataTable
+            Dim sovitin As New DataSet1TableAdapters.taHallintaTableAdapter
+            sovitin.FillByKuukausi(laskut, CInt(CSVkuu), CInt(CSVvuosi))
+            DataTable2CSV(laskut, CSVpolku)
+
+            'Tiedosto sähköpostiin:
+            frmMailCSV.ShowDialog()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Virhe_VieTiedotCSV")
+        End Try
+    End Sub
+
+    'Ohje -> Tarkista päivitykset
+    Private Sub TarkistaPäivityksetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TarkistaPäivityksetToolStripMenuItem.Click
+        Try
+            If Not Deployment.Application.ApplicationDeployment.IsNetworkDeployed Then
+                MessageBox.Show("Ohjelmaa ei ole asennettu verkosta, joten päivityksiä ei voi tarkistaa.", "Tarkista päivitykset")
+                Exit Sub
+            End If
+            Dim asennus As Deployment.Application.ApplicationDeployment = Deployment.Application.ApplicationDeployment.CurrentDeployment
+            If asennus.CheckForUpdate() Then
+                asennus.Update()
+                MessageBox.Show("Päivitys on asennettu. Käynnistä ohjelma uudelleen.", "Tarkista päivitykset")
+            Else
+                MessageBox.Show("Ohjelma on ajan tasalla (versio " & VersioNro & ").", "Tarkista päivitykset")
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Virhe_TarkistaPäivitykset")
+        End Try
+    End Sub
+
 End Class

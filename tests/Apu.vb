@@ -65,6 +65,14 @@ Public Module Apu
                      End Sub)
     End Sub
 
+    ''' <summary>Answers the next input box with the given text.</summary>
+    Public Sub Kirjoita(ByVal teksti As String)
+        Kun(Of Form)(Sub(d)
+                         d.Controls.OfType(Of TextBox)().First().Text = teksti
+                         d.AcceptButton.PerformClick()
+                     End Sub)
+    End Sub
+
     ''' <summary>Clicks a button as a user does: its tab is brought forward first.</summary>
     Public Sub Paina(ByVal nappi As Control)
         Dim c As Control = nappi.Parent
