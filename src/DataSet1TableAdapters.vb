@@ -70,6 +70,15 @@ Namespace DataSet1TableAdapters
         End Function
     End Class
 
+    Public Class qryAsiakkaanTyötTableAdapter
+        Inherits TaulunSovitin
+
+        ''' <summary>The work rows of the invoices whose owner is the given customer.</summary>
+        Public Overridable Function FillByAsiakas(ByVal dataTable As DataSet1.qryAsiakkaanTyötDataTable, ByVal AsiakasRivi As Integer) As Integer
+            Return Täytä(dataTable, "SELECT * FROM qryAsiakkaanTyöt WHERE AsiakasRivi = ? ORDER BY Laskunpvm, Laskunumero", AsiakasRivi)
+        End Function
+    End Class
+
     Public Class qryMyyntiraporttiTableAdapter
         Inherits TaulunSovitin
 

@@ -795,4 +795,88 @@ Partial Public Class frmMDIpää
         End Try
     End Sub
 
+    'Tee hyvityslasku: uusi lasku samoille osapuolille, rivit vastakkaisin etumerkein:
+    Private Sub btnHyvitys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHyvitys.Click
+        Dim strAlkuperäinen As String = LaskuRivi.ToString
+
+        Try
+            If MessageBox.Show("Tehdäänkö laskusta " & txtLaskunumero.Text & " hyvityslasku?", "Hyvityslasku", MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
+
+            txtLaskunPäivä.Text = DateTime.Today.ToShortDateString
+            txtEräpäivä.Text = DateAdd(DateInterval.Day, Maksuehto, Date.Today).ToShortDateString
+            LisääLasku()
+            LisääLaskunAsiakas(LaskuRivi.ToString, "OM")
+            If txtHaNimi.Text <> "" And HaNro > 0 Then LisääLaskunAsiakas(LaskuRivi.ToString, "HA")
+            LisääLaskunAsiakas(LaskuRivi.ToString, "MA")
+            SuoritaSQL("INSERT INTO tblTyöerittely (Laskurivi, Kuvaus, Määrä, Yksikkö, Veloitus, Yhteensä, AleProsentti, Rivi, YhteensäALV, ALV) " _
+                & "SELECT ?, Kuvaus, -Määrä, Yksikkö, Veloitus, -Yhteensä, AleProsentti, Rivi, -YhteensäALV, -ALV FROM tblTyöerittely WHERE Laskurivi = ?", LaskuRivi, CInt(strAlkuperäinen))
+
+            Hyvitys = True
+            HaeErittely(LaskuRivi.ToString)
+            txtViitenro.Text = Viitenumero.Tarkista(txtLaskunumero.Text)
+            TallennaLasku(LaskuRivi.ToString)
+            btnHyvitys.Enabled = False
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "btnHyvitys_Click")
+        End Try
+    End Sub
+
+    Private Sub btnTulostaLisatiedot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTulostaLisatiedot.Click
+        Try
+            btnTallennaLasku_Click(sender, e)
+            If Perus.LisenssiOK = True Then
+                'Lisätiedot laskun esikatseluun omalla raportillaan:
+                Using esikatselu As New Form1
+                    esikatselu.Text = "Lisätietojen esikatselu"
+                    esikatselu.ReportViewer1.LocalReport.ReportEmbeddedResource = "YleisLastu.Lisatiedot.rdlc"
+                    esikatselu.ShowDialog()
+                End Using
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "btnTulostaLisatiedot_Click")
+        End Try
+    End Sub
+
+    'Lasku PDF-tiedostona maksajan sähköpostiin:
+    Private Sub btnMailPdf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMailPdf.Click
+        Try
+            btnTallennaLasku_Click(sender, e)
+            If Perus.LisenssiOK = False Then Exit Sub
+
+            If txtMaSähköposti.Text = "" Then
+                MessageBox.Show("Maksajan sähköpostiosoite puuttuu!", "Varoitus")
+                Exit Sub
+            End If
+            If SMTP = "" Then
+                MessageBox.Show("SMTP-palvelimen osoite puuttuu!" + Environment.NewLine + "Lisää palvelin perustietoihin.", "Varoitus")
+                Exit Sub
+            End If
+
+            Me.tblYritysTableAdapter.Fill(Me.DataSet1.tblYritys)
+            Me.tblLaskutTableAdapter.FillByLaskurivi(Me.DataSet1.tblLaskut, LaskuRivi)
+            Me.tblTyöerittelyTableAdapter.FillByLaskurivi(Me.DataSet1.tblTyöerittely, LaskuRivi)
+            Me.tblAsiakkaatTableAdapter.FillByAsiakasnumero(Me.DataSet1.tblAsiakkaat, MaNro)
+            Dim strPolku As String = IO.Path.Combine(IO.Path.GetTempPath(), "Lasku_" & Laskunro & ".pdf")
+            IO.File.WriteAllBytes(strPolku, ReportViewer1.LocalReport.Render("PDF"))
+
+            System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
+            Using mail As New System.Net.Mail.MailMessage(), liite As New System.Net.Mail.Attachment(strPolku)
+                mail.From = New System.Net.Mail.MailAddress(Sähköposti)
+                mail.To.Add(txtMaSähköposti.Text)
+                mail.Subject = "Lasku " & Laskunro
+                mail.Body = "Liitteenä lasku " & Laskunro & "."
+                mail.Attachments.Add(liite)
+                Dim client As New System.Net.Mail.SmtpClient(SMTP)
+                client.Port = 25
+                client.Send(mail)
+            End Using
+            System.Windows.Forms.Cursor.Current = Cursors.Default
+            MessageBox.Show("Lasku lähetetty osoitteeseen " & txtMaSähköposti.Text, "Lähetä lasku")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "btnMailPdf_Click")
+        Finally
+            System.Windows.Forms.Cursor.Current = Cursors.Default
+        End Try
+    End Sub
+
 End Class

@@ -35,6 +35,21 @@ Public Module Apu
                    End Function)
     End Sub
 
+    ''' <summary>Drops the actions whose windows did not open.</summary>
+    Public Sub Peru()
+        Toimet.Clear()
+    End Sub
+
+    ''' <summary>Opens a saved invoice by its number through File > Hallinnoi laskuja.</summary>
+    Public Sub AvaaLasku(ByVal numero As String)
+        Kun(Of frmValitseLasku)(Sub(d)
+                                    Dim r As DataGridViewRow = d.LaskutDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells("Laskunumero").Value.ToString = numero)
+                                    d.LaskutDataGridView.CurrentCell = r.Cells("Laskunumero")
+                                    d.btnAvaa.PerformClick()
+                                End Sub)
+        Valitse(Pää().HallinnoiLaskujaToolStripMenuItem)
+    End Sub
+
     Private Sub Ajastin_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ajastin.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then

@@ -5,10 +5,11 @@ set -u
 cd "$(dirname "$0")"
 dotnet build YleisLastu.Tests.vbproj -nologo -v q || exit 1
 koti=$(mktemp -d)
-Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+# Xvfb picks a free display and writes its number.
+Xvfb -displayfd 3 -screen 0 1280x1024x24 3>"$koti/naytto" >/dev/null 2>&1 &
 xvfb=$!
-sleep 1
-HOME=$koti XDG_CONFIG_HOME=$koti/config DISPLAY=:97 MONO_IOMAP=all LANG=fi_FI.UTF-8 LC_ALL=fi_FI.UTF-8 \
+for i in $(seq 50); do [ -s "$koti/naytto" ] && break; sleep 0.2; done
+HOME=$koti XDG_CONFIG_HOME=$koti/config DISPLAY=:$(cat "$koti/naytto") MONO_IOMAP=all LANG=fi_FI.UTF-8 LC_ALL=fi_FI.UTF-8 \
   timeout 1500 mono bin/Debug/runner/nunit3-console.exe bin/Debug/YleisLastu.Tests.dll --inprocess --noresult --work="$koti" > "$koti/tulos.txt" 2>&1
 koodi=$?
 kill $xvfb 2>/dev/null
