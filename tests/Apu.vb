@@ -119,7 +119,11 @@ Public Module Apu
 
     ''' <summary>The first value of a query on the program's database file.</summary>
     Public Function Kysy(ByVal sql As String, ByVal ParamArray arvot() As Object) As Object
-        Using yhteys As New SqliteConnection("Data Source=" & Tietokanta() & ";Version=3")
+        Return KysyKannasta(Tietokanta(), sql, arvot)
+    End Function
+
+    Public Function KysyKannasta(ByVal kanta As String, ByVal sql As String, ByVal ParamArray arvot() As Object) As Object
+        Using yhteys As New SqliteConnection("Data Source=" & kanta & ";Version=3")
             yhteys.Open()
             Using komento As SqliteCommand = yhteys.CreateCommand()
                 komento.CommandText = sql

@@ -48,4 +48,33 @@ Public Class KaynnistysTests
             Perus.LisenssiOK = True
         End Try
     End Sub
+
+    <Test>
+    Public Sub Ohjelma_kaynnistyy_omasta_kaynnistyksestaan()
+        ' YleisLastu.exe started as a user starts it: splash, then the main window, whose Load
+        ' creates the database in a data folder of its own.
+        Dim koti As String = IO.Path.Combine(IO.Path.GetTempPath(), "Kaynnistys_" & Guid.NewGuid().ToString("N"))
+        Dim alku As New Diagnostics.ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "YleisLastu.exe") & """") With {.UseShellExecute = False}
+        alku.EnvironmentVariables("XDG_CONFIG_HOME") = koti
+        alku.EnvironmentVariables("HOME") = koti
+        Dim kanta As String = IO.Path.Combine(koti, "YleisLastu", "YleisLastu", "YleisLastu.lda")
+        Using ohjelma As Diagnostics.Process = Diagnostics.Process.Start(alku)
+            Try
+                Dim raja As Date = Date.Now.AddSeconds(60)
+                Dim kokeilu As String = ""
+                While Date.Now < raja AndAlso kokeilu = ""
+                    Threading.Thread.Sleep(500)
+                    Try
+                        If IO.File.Exists(kanta) Then kokeilu = Convert.ToString(KysyKannasta(kanta, "SELECT Demopvm2 FROM tblYritys"))
+                    Catch ex As Exception
+                    End Try
+                End While
+                Assert.That(ohjelma.HasExited, [Is].False)
+                Assert.That(kokeilu, [Is].Not.Empty, "kokeiluaika ei alkanut")
+                Assert.That(KysyKannasta(kanta, "SELECT COUNT(*) FROM pragma_table_info('tblLaskut') WHERE name = 'Hyvitys'"), [Is].EqualTo(1))
+            Finally
+                If Not ohjelma.HasExited Then ohjelma.Kill()
+            End Try
+        End Using
+    End Sub
 End Class
