@@ -523,7 +523,7 @@ Partial Public Class frmMDIpää
         End If
     End Sub
 
-    Private Sub txtSähköpostiosoite_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSähköpostiosoite.TextChanged
+    Private Sub txtSähköpostiosoite_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSähköpostiosoite.TextChanged, txtYtunnus.TextChanged
         If optOm.Checked Then
             optOm_CheckedChanged(sender, e)
         End If
@@ -582,7 +582,7 @@ Partial Public Class frmMDIpää
         End If
     End Sub
 
-    Private Sub txtHaSähköposti_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHaSähköposti.TextChanged
+    Private Sub txtHaSähköposti_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHaSähköposti.TextChanged, txtHaYtunnus.TextChanged
         If optHa.Checked Then
             optHa_CheckedChanged(sender, e)
         End If

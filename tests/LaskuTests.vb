@@ -85,6 +85,27 @@ Public Class LaskuTests
     End Sub
 
     <Test>
+    Public Sub Ytunnus_sailyy_asiakkaalla_ja_maksajalla_kun_lasku_tallennetaan()
+        Dim f As frmMDIpää = Pää()
+        Valitse(f.UuusiLaskuToolStripMenuItem)
+        Paina(f.btnUusiAsiakas)
+        f.txtAsiakkaanNimi.Text = "Tunnus Oy"
+        f.txtYtunnus.Text = "1234567-1"
+        Paina(f.btnTallennaAsiakas)
+        LisääRivi(f, "Työ", "1", "10")
+        Paina(f.btnTallennaLasku)
+        Assert.That(Kysy("SELECT Ytunnus FROM tblAsiakkaat WHERE Rivi = ?", OmNro), [Is].EqualTo("1234567-1"))
+        Assert.That(Kysy("SELECT Ytunnus FROM tblLaskunbAsiakkaat WHERE LaskuRivi = ? AND Rooli = 'MA'", LaskuRivi), [Is].EqualTo("1234567-1"))
+
+        ' The holder's Y-tunnus follows to the payer the same way while Haltija is chosen.
+        Paina(f.btnUusiHa)
+        f.txtHaNimi.Text = "Haltija Ky"
+        f.optHa.Checked = True
+        f.txtHaYtunnus.Text = "7654321-7"
+        Assert.That(f.txtMaYtunnus.Text, [Is].EqualTo("7654321-7"))
+    End Sub
+
+    <Test>
     Public Sub Valmis_laskutettavaksi_asettaa_paivat_ja_viitenumeron()
         Dim f As frmMDIpää = UusiLaskuOmistajalla("Valmis Oy")
         Paina(f.btnTallennaLasku)
