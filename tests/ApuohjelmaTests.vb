@@ -71,6 +71,49 @@ Public Class ApuohjelmaTests
     End Sub
 
     <Test>
+    Public Sub Paivitys_samasta_versiosta_vastaa_ajan_tasalla()
+        Päivitys("1.0.0.0", Sub(versiotiedosto, vanha)
+                                Assert.That(Viestit, Has.Some.Contains("Ohjelma on ajan tasalla (versio 1.0.0.0)"))
+                                Assert.That(IO.File.ReadAllText(versiotiedosto), [Is].EqualTo(vanha))
+                            End Sub)
+    End Sub
+
+    <Test>
+    Public Sub Uudempi_versio_asennetaan_paivityspaikasta()
+        Päivitys("1.0.1.0", Sub(versiotiedosto, vanha)
+                                Assert.That(Viestit, Has.Some.Contains("Päivitys on asennettu. Käynnistä ohjelma uudelleen."))
+                                Assert.That(IO.File.ReadAllText(versiotiedosto), Does.Contain("version=""1.0.1.0"""))
+                            End Sub)
+    End Sub
+
+    ''' <summary>Installs the program from a folder of its own (YleisLastu.application beside
+    ''' YleisLastu.exe), publishes the given version there, chooses Tarkista päivitykset and puts
+    ''' the program's folder back.</summary>
+    Private Sub Päivitys(ByVal versio As String, ByVal tarkista As Action(Of String, String))
+        Dim ohjelma As String = GetType(frmMDIpää).Assembly.Location
+        Dim asennus As String = IO.Path.ChangeExtension(ohjelma, ".application")
+        Dim versiotiedosto As String = ohjelma & ".manifest"
+        Dim vanha As String = IO.File.ReadAllText(versiotiedosto)
+        Dim julkaisu As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "Julkaisu_" & Guid.NewGuid().ToString("N"))).FullName
+        Dim julkaistu As String = IO.Path.Combine(julkaisu, "YleisLastu.application")
+        Dim manifesti = Function(v As String) "<?xml version=""1.0"" encoding=""utf-8""?>" _
+            & "<asmv1:assembly manifestVersion=""1.0"" xmlns=""urn:schemas-microsoft-com:asm.v2"" xmlns:asmv1=""urn:schemas-microsoft-com:asm.v1"">" _
+            & "<assemblyIdentity name=""YleisLastu.application"" version=""" & v & """ xmlns=""urn:schemas-microsoft-com:asm.v1"" />" _
+            & "<deployment install=""true""><deploymentProvider codebase=""" & New Uri(julkaistu).AbsoluteUri & """ /></deployment></asmv1:assembly>"
+        Try
+            IO.File.WriteAllText(asennus, manifesti("1.0.0.0"))
+            IO.File.WriteAllText(julkaistu, manifesti(versio))
+            IO.File.WriteAllText(IO.Path.Combine(julkaisu, "YleisLastu.exe.manifest"), vanha.Replace("1.0.0.0", versio))
+            Viestit.Clear()
+            Valitse(Pää().TarkistaPäivityksetToolStripMenuItem)
+            tarkista(versiotiedosto, vanha)
+        Finally
+            IO.File.Delete(asennus)
+            IO.File.WriteAllText(versiotiedosto, vanha)
+        End Try
+    End Sub
+
+    <Test>
     Public Sub Vaara_lisenssiavain_hylataan_eika_mitaan_tallenneta()
         Dim f As frmMDIpää = Pää()
         For Each avain As String In {"ABCD-EFGH-1234", New String("7"c, 208)}
