@@ -17,7 +17,7 @@ Module ExportToCSV
             Dim sep As String = ""
             Dim builder As New System.Text.StringBuilder
             For Each col As DataColumn In table.Columns
-                builder.Append(sep).Append(col.ColumnName)
+                builder.Append(sep).Append(QuoteField(col.ColumnName, sepChar))
                 sep = sepChar
             Next
             writer.WriteLine(builder.ToString())
@@ -29,7 +29,7 @@ Module ExportToCSV
 
                 For Each col As DataColumn In table.Columns
                     ' DBNull becomes an empty field; with no rows only the header is written.
-                    builder.Append(sep).Append(row(col.ColumnName))
+                    builder.Append(sep).Append(QuoteField(row(col.ColumnName).ToString, sepChar))
                     sep = sepChar
                 Next
                 writer.WriteLine(builder.ToString())
@@ -39,5 +39,14 @@ Module ExportToCSV
             If Not writer Is Nothing Then writer.Close()
         End Try
     End Sub
+    '*****************************************************************************
+    ' A value holding the separator, a quote or a line break is put in quotes, with its quotes
+    ' doubled, so that it stays one field.
+    Private Function QuoteField(ByVal value As String, ByVal sepChar As String) As String
+        If value.Contains(sepChar) OrElse value.IndexOfAny({""""c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            Return """" & value.Replace("""", """""") & """"
+        End If
+        Return value
+    End Function
 
 End Module

@@ -794,13 +794,14 @@ Module Tietokanta
             ' Booleans are written as 0 or 1: CInt(True) is -1 in VB, so multiplying by -1 gives
             ' 1, and False gives 0. HaeLasku tests Valmis and ALV_nolla against 1. A new invoice
             ' always starts with Maksettu 0 and Hyvitys 0. Yhteensä_eur is the work total plus
-            ' VAT, for example 100 + 24 = 124. A decimal comma from the current culture is turned
-            ' into a dot for the SQL literal.
+            ' VAT, for example 100 + 24 = 124; the VAT is read with either decimal mark, as the
+            ' zero-VAT box holds "0.00". A decimal comma from the current culture is turned into a
+            ' dot for the SQL literal.
             strSQL = "INSERT INTO tblLaskut (Valmis, Laskunpvm, Viitenumero, Eräpvm, Yhteensä_eur, ALV_eur, Asiakasviite, Laskutuslisä, ALV_nolla, Maksettu, Laskunumero, Maksutapa, Lisätiedot, AsentajaTunnus, OmRivi, MaRivi, Maksaja, Hyvitys) VALUES (" _
                 & CInt(frmMDIpää.cheValmisLaskutettavaksi.Checked) * -1 & ", '" _
                 & strPaiva & "', ?, '" _
                 & strEräPäivä & "', " _
-                & Replace((CDbl(frmMDIpää.txtLaskuYhteensä.Text) + CDbl(frmMDIpää.txtALV.Text)).ToString, ",", ".") & ", ?, ?, ?, " _
+                & Replace((CDbl(frmMDIpää.txtLaskuYhteensä.Text) + Lukuarvo(frmMDIpää.txtALV.Text)).ToString, ",", ".") & ", ?, ?, ?, " _
                 & CInt(frmMDIpää.cheALV0.Checked) * -1 & ", " _
                 & 0 & ", " _
                 & Perus.Seuraavanro & ", ?, ?, ?, ?, ?, '" _

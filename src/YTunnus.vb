@@ -15,9 +15,9 @@ Public Class Ytunnus
                 Return False
             End If
 
-            ' The index always works out to 7, so the hyphen must be the eighth character; input
-            ' under 8 characters throws and ends in the catch.
-            If Ytunnus.Substring(Ytunnus.Length - (Ytunnus.Length - 7), 1) = "-" Then 'Tarkastaa onko kohdassa tunnus oikea tunnus
+            ' The hyphen stands before the last digit; a shorter ID is padded with leading zeros
+            ' below.
+            If Ytunnus.Substring(Ytunnus.Length - 2, 1) = "-" Then 'Tarkastaa onko kohdassa tunnus oikea tunnus
 
                 While Ytunnus.Length < 9
                     Ytunnus = "0" & Ytunnus 'Lisää nollia tarvittaessa, tunnus pitää olla 9 merkkiä pitkä

@@ -472,7 +472,7 @@ Partial Public Class frmMDIpää
             Else
                 ' For example, 122,85 with ALVpro 24 gives 29,484, which rounds to 29,48.
                 txtTyöAlv.Text = Math.Round((Convert.ToDecimal(txtYhteensä.Text) * (ALVpro / 100)), 2).ToString("0.00")
-                txtTyöYhteensäALV.Text = txtYhteensä.Text
+                txtTyöYhteensäALV.Text = (Convert.ToDecimal(txtYhteensä.Text) + Convert.ToDecimal(txtTyöAlv.Text)).ToString("0.00")
             End If
 
             ' LaskuRivi 0 means no invoice record exists yet, so one is created before its first
@@ -626,7 +626,9 @@ Partial Public Class frmMDIpää
                 If cheLaskutuslisä.Checked = True Then
                     txtLaskutuslisä.Text = Laskutuslisä.ToString
                     ' The surcharge row is always added and removed under row number 999, apart
-                    ' from ordinary rows, which are numbered from 1.
+                    ' from ordinary rows, which are numbered from 1. A new invoice is stored first,
+                    ' so that the row goes under its LaskuRivi.
+                    If LaskuRivi = 0 Then LisääLasku()
                     LisääTyörivi(999)
                     HaeErittely(LaskuRivi.ToString)
                 Else
@@ -683,8 +685,8 @@ Partial Public Class frmMDIpää
                     btnTyömääräys.Enabled = False
                 End If
             End If
-            ' Set both when the box is ticked and when it is unticked.
-            Valmis = True
+            ' Follows the box: ticked is an invoice, unticked a work order.
+            Valmis = cheValmisLaskutettavaksi.Checked
 
             'Viitenumero tietokenttään:
             txtViitenro.Text = Viitenumero.Tarkista(txtLaskunumero.Text)

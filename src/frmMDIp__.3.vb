@@ -398,6 +398,7 @@ Partial Public Class frmMDIpää
         ' Clears the payer fields and reopens fetch and new so that another payer can be picked or
         ' entered.
         txtMaAsiakasnumero.Text = "0"
+        Asiakas.MaNro = 0
         txtMaNimi.Text = ""
         txtMaOsoite.Text = ""
         txtMaPostinumero.Text = ""

@@ -22,10 +22,10 @@ Public Class frmMailCSV
             Return
         End If
 
+        ' Instantiate a new instance of the MailMessage
+        Dim mail As New System.Net.Mail.MailMessage()
+        Dim client As New System.Net.Mail.SmtpClient(SMTP)
         Try
-            ' Instantiate a new instance of the MailMessage
-            Dim mail As New System.Net.Mail.MailMessage()
-            Dim client As New System.Net.Mail.SmtpClient(SMTP)
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
             ' Set some of the MailMessage properties
@@ -49,13 +49,16 @@ Public Class frmMailCSV
 
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
-            ' The attachment holds the file open until disposed, so it is released only after a
-            ' successful send.
+            ' The attachment holds the file open until disposed; after a failed send the message
+            ' releases it below.
             attachment.Dispose() 'Ohjelmaa ei kaadeta, mutta tiedostoa ei saa avata, koska attachment on avoinnaa! Muista viedä lähetetty sähköpostiin, mutta tiedosta lähetyksen jälkeen
         Catch ex As Exception
             ' Any failure here, such as a malformed address, a missing attachment file or an SMTP
             ' error, shows the message and leaves the dialog open for correction.
             MessageBox.Show(ex.Message, "OK_Button_Click")
+        Finally
+            mail.Dispose()
+            client.Dispose()
         End Try
 
     End Sub

@@ -19,10 +19,8 @@ Module printPDF
             Dim psiStartInfo As System.Diagnostics.ProcessStartInfo
             cfg = New System.Drawing.Printing.PrintDocument
             DefaultPrinter = cfg.PrinterSettings.PrinterName
-            ' Every exception, including Reader not starting, is swallowed, so the caller gets no
-            ' sign of failure.
+            ' A failure, such as Reader not starting or no default printer, is shown to the user.
             Try
-                ' Without a valid default printer nothing is printed and nothing is reported.
                 If cfg.PrinterSettings.IsValid Then
                     strPrinterName = DefaultPrinter.Trim
                     strPrintLaunchExecutable = "AcroRd32.exe"
@@ -52,8 +50,11 @@ Module printPDF
                     prcCommandLine.Dispose()
                     prcCommandLine = Nothing
                     psiStartInfo = Nothing
+                Else
+                    MessageBox.Show("Oletustulostin puuttuu, tulostus ei onnistunut.", "printPDF")
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "printPDF")
             End Try
     End Sub
 End Module

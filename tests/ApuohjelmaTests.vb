@@ -26,7 +26,7 @@ Public Class ApuohjelmaTests
     <Test>
     Public Sub Kuukauden_laskut_viedaan_CSV_tiedostoon_ja_lahetetaan()
         Dim f As frmMDIpää = Pää()
-        For Each nimi As String In {"CSV Oy 1", "CSV Oy 2"}
+        For Each nimi As String In {"CSV Oy 1", "CSV; ""Oy"" 2"}
             UusiLaskuOmistajalla(nimi)
             Paina(f.btnTallennaLasku)
         Next
@@ -47,7 +47,8 @@ Public Class ApuohjelmaTests
             Dim rivit() As String = IO.File.ReadAllLines(tiedosto)
             Assert.That(rivit(0), Does.StartWith("Rivi;Laskunumero;AsiakkaanNimi"))
             Assert.That(rivit.Length, [Is].EqualTo(laskuja + 1))
-            Assert.That(rivit.Skip(1), Has.Some.Contains("CSV Oy 2"))
+            ' A value holding the separator or a quote is quoted, with its quotes doubled.
+            Assert.That(rivit.Skip(1), Has.Some.Contains(";""CSV; """"Oy"""" 2"";"))
             Dim viesti As String = smtp.Odota()
             Assert.That(viesti, Does.Contain("kirjanpito@example.com"))
             Assert.That(viesti, Does.Contain("Kuukauden " & Date.Today.Month & "/" & Date.Today.Year & " laskut"))

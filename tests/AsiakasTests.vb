@@ -71,6 +71,11 @@ Public Class AsiakasTests
         f.optMuu.Checked = True
         Assert.That(f.txtMaNimi.Text, [Is].Empty)
         Assert.That(f.btnUusiMa.Enabled, [Is].True)
+        ' Without a payer picked, the new invoice is not stored.
+        Viestit.Clear()
+        Paina(f.btnTallennaLasku)
+        Assert.That(Viestit, Has.Some.Contains("Maksajan tiedot puuttuu!"))
+        Assert.That(LaskuRivi, [Is].EqualTo(0))
         f.optOm.Checked = True
         Assert.That(f.txtMaNimi.Text, [Is].EqualTo("Tilaaja Oy"))
         Assert.That(MaNro, [Is].EqualTo(OmNro))

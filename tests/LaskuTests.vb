@@ -10,6 +10,8 @@ Public Class LaskuTests
         Assert.That(CDec(f.TyöerittelyDataGridView.Item(5, 0).Value), [Is].EqualTo(100D))
         Assert.That(f.txtLaskuYhteensä.Text, [Is].EqualTo("100,00"))
         Assert.That(f.txtALV.Text, [Is].EqualTo("24,00"))
+        ' The row's VAT-inclusive total is the net total plus its VAT.
+        Assert.That(Kysy("SELECT YhteensäALV FROM tblTyöerittely WHERE Laskurivi = ?", LaskuRivi), [Is].EqualTo(124D))
 
         LisääRivi(f, "Tarvikkeet", "1", "10")
         Assert.That(f.TyöerittelyDataGridView.Rows.Count, [Is].EqualTo(2))
@@ -46,11 +48,29 @@ Public Class LaskuTests
         Application.DoEvents()
         Assert.That(Kysy("SELECT COUNT(*) FROM tblTyöerittely WHERE Laskurivi = ? AND Rivi = 999", LaskuRivi), [Is].EqualTo(0))
         Assert.That(f.txtLaskuYhteensä.Text, [Is].EqualTo("100,00"))
+
+        ' Ticked on a new invoice, the surcharge row goes to the invoice that the tick stores.
+        f = UusiLaskuOmistajalla("Lisä Oy 2")
+        f.cheLaskutuslisä.Checked = True
+        Application.DoEvents()
+        Assert.That(LaskuRivi, [Is].GreaterThan(0))
+        Assert.That(Kysy("SELECT COUNT(*) FROM tblTyöerittely WHERE Laskurivi = ? AND Rivi = 999", LaskuRivi), [Is].EqualTo(1))
+        Assert.That(Kysy("SELECT COUNT(*) FROM tblTyöerittely WHERE Laskurivi = 0"), [Is].EqualTo(0))
     End Sub
 
     <Test>
     Public Sub Poista_laskusta_ALV_nollaa_veron_ja_palauttaa_sen()
+        ' A new invoice with ALV 0 % ticked before it is stored is stored with zero VAT.
         Dim f As frmMDIpää = UusiLaskuOmistajalla("Alv Oy")
+        f.cheALV0.Checked = True
+        Application.DoEvents()
+        Viestit.Clear()
+        LisääRivi(f, "Työ", "1", "100")
+        Assert.That(Viestit, [Is].Empty)
+        Assert.That(Kysy("SELECT ALV_nolla FROM tblLaskut WHERE Rivi = ?", LaskuRivi), [Is].True)
+        Assert.That(Kysy("SELECT COUNT(*) FROM tblTyöerittely WHERE Laskurivi = 0"), [Is].EqualTo(0))
+
+        f = UusiLaskuOmistajalla("Alv Oy 2")
         LisääRivi(f, "Työ", "1", "100")
         f.cheALV0.Checked = True
         Application.DoEvents()
@@ -116,6 +136,10 @@ Public Class LaskuTests
         Assert.That(f.txtViitenro.Text, [Is].EqualTo(Viitenumero.Tarkista(f.txtLaskunumero.Text)))
         Assert.That(f.txtViitenro.Text.Replace(" ", ""), [Is].EqualTo(f.txtLaskunumero.Text & (10 - (f.txtLaskunumero.Text.Select(Function(c, i) Val(c) * {7, 3, 1}((f.txtLaskunumero.Text.Length - 1 - i) Mod 3)).Sum() Mod 10)) Mod 10))
         Assert.That(f.btnTulosta.Enabled, [Is].True)
+        ' Unticked, the invoice goes back to a work order.
+        f.cheValmisLaskutettavaksi.Checked = False
+        Assert.That(f.btnTulosta.Enabled, [Is].False)
+        Assert.That(Valmis, [Is].False)
         Dim päivä As Boolean = f.txtLaskunPäivä.Enabled
         Paina(f.btnMuutaPvm)
         Assert.That(f.txtLaskunPäivä.Enabled, [Is].EqualTo(Not päivä))
