@@ -238,11 +238,11 @@ Partial Public Class frmMDIpää
 
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeneErittely.Click
+    Private Sub btnMeneErittely_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeneErittely.Click
         TabControl1.SelectedTab = tabTyoErittely
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeneLaskutus.Click
+    Private Sub btnMeneLaskutus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeneLaskutus.Click
         TabControl1.SelectedTab = tabLaskutus
     End Sub
 
@@ -418,13 +418,13 @@ Partial Public Class frmMDIpää
 
     End Sub
 
-    Private Sub txtOsaNimike_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAsiakasviite.KeyPress, txtLisätiedot.KeyPress, txtMaNimi.KeyPress, txtMaOsoite.KeyPress, txtMaPtp.KeyPress
+    Private Sub TekstitIsolla_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAsiakasviite.KeyPress, txtLisätiedot.KeyPress, txtMaNimi.KeyPress, txtMaOsoite.KeyPress, txtMaPtp.KeyPress
         TekstitIsolla(sender, e)
 
     End Sub
 
     'Työt ja tarvikkeet
-    Private Sub cheALV0_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cheALV0.CheckedChanged
+    Private Sub cheALV0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cheALV0.CheckedChanged
         Try
             ' EventsOn is cleared while cheTyöAlv is set from code, so handlers that test the flag
             ' skip that change. It is restored before MuutaALV runs.

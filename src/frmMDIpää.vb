@@ -1,7 +1,7 @@
 Partial Public Class frmMDIpää
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmMDIPää_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMDIpää_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             'Näkymä pysyy näytöllä pidempään:
@@ -388,7 +388,7 @@ Partial Public Class frmMDIpää
 
     End Sub
 
-    Private Sub cheALV0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtYhteensä_eur.TextChanged
+    Private Sub txtYhteensä_eur_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtYhteensä_eur.TextChanged
 
         Dim ALV As Double
         Try
@@ -407,7 +407,7 @@ Partial Public Class frmMDIpää
 
     ' Runs when the tab is chosen: Mono raises a tab page's Enter on every focus move inside the
     ' page, which would lock the fields that Lisää/Tallenna has just opened.
-    Private Sub tabErittely_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         If TabControl1.SelectedTab IsNot tabTyoErittely Then Exit Sub
         txtSelite.Enabled = False
         txtMäärä.Enabled = False

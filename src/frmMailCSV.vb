@@ -69,7 +69,7 @@ Public Class frmMailCSV
         Me.Close()
     End Sub
 
-    Private Sub frmMail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMailCSV_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txtFrom.Text = Sähköposti.ToString
         txtTo.Text = ""
         ' For example, month 3 and year 2024 give "Kuukauden 3/2024 laskut".
