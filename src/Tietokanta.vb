@@ -441,8 +441,6 @@ Module Tietokanta
 
     End Function
 
-    'Lasku2
-
     Sub HaeLasku(ByVal strLaskurivi As String)  'Haetaan aktiivinen lasku. Parametrina lasku numero
         Dim cOledbyhteys As New OleDbConnection
         Dim cOledbkomento As OleDbCommand
@@ -485,9 +483,9 @@ Module Tietokanta
 
                         ' The "." in the pattern is a literal, so the dates always show as
                         ' dd.MM.yyyy whatever the culture. The save routines parse this text back.
-                        .txtLaskunPäivä.Text = Convert.ToString(Format(cOledbKyselytulos("Laskunpvm"), "dd.MM.yyyy"))
+                        .txtLaskunPäivä.Text = Format(cOledbKyselytulos("Laskunpvm"), "dd.MM.yyyy")
                         .txtViitenro.Text = Convert.ToString(cOledbKyselytulos("Viitenumero"))
-                        .txtEräpäivä.Text = Convert.ToString(Format(cOledbKyselytulos("Eräpvm"), "dd.MM.yyyy"))
+                        .txtEräpäivä.Text = Format(cOledbKyselytulos("Eräpvm"), "dd.MM.yyyy")
                         EventsOn = False
                         .txtYhteensä_eur.Text = Convert.ToString(cOledbKyselytulos("Yhteensä_eur"))
                         .txtALV.Text = Convert.ToString(cOledbKyselytulos("ALV_eur"))
@@ -758,7 +756,6 @@ Module Tietokanta
         Dim intLaskunro As Integer
         Dim lngSuoraseuraavaro As Long
         Dim MaksajaRooli As String
-        Dim intOma As Integer = 0
         Dim strPaiva, strEräPäivä As String
 
         Try
@@ -806,7 +803,7 @@ Module Tietokanta
                 & 0 & ", " _
                 & Perus.Seuraavanro & ", ?, ?, ?, ?, ?, '" _
                 & MaksajaRooli & "', " _
-                & intOma & " ); "
+                & 0 & " ); "
 
             cOledbyhteys.ConnectionString = My.Settings.YleisLastuConnectionString
             cOledbyhteys.Open()
@@ -1059,7 +1056,7 @@ Module Tietokanta
         Dim strSQL As String = ""
         Dim strISO As String
 
-        Dim strSales As String
+        Dim strAle As String
 
         Try
 
@@ -1070,9 +1067,9 @@ Module Tietokanta
             End If
 
             If frmYritys.cheAleSarake.Checked Then
-                strSales = "True"
+                strAle = "True"
             Else
-                strSales = "False"
+                strAle = "False"
             End If
 
 
@@ -1129,7 +1126,7 @@ Module Tietokanta
              & "Logo = ? , " _
              & "Seuraavanro = ? , " _
              & "TekstitIsolla = " & """" & strISO & """" & " , " _
-             & "AleSarake = " & strSales & " , " _
+             & "AleSarake = " & strAle & " , " _
              & "SMTP = ? "
 
             cOledbyhteys.ConnectionString = My.Settings.YleisLastuConnectionString

@@ -604,7 +604,7 @@ Partial Public Class frmMDIpää
             SaveFileDialog1.FileName = "Yleislastu_varmuuskopio.bak"
             SaveFileDialog1.ShowDialog()
 
-            sTarget = SaveFileDialog1.FileName.ToString
+            sTarget = SaveFileDialog1.FileName
 
             ' A cancelled dialog leaves FileName at the preset bare name, while a confirmed choice
             ' gives a full path. Comparing with the preset detects the cancel.
@@ -641,7 +641,7 @@ Partial Public Class frmMDIpää
             OpenFileDialog1.FileName = "Yleislastu_varmuuskopio.bak"
             OpenFileDialog1.ShowDialog()
 
-            sSource = OpenFileDialog1.FileName.ToString
+            sSource = OpenFileDialog1.FileName
 
             ' Same cancel test as in the backup.
             If sSource = "Yleislastu_varmuuskopio.bak" Then

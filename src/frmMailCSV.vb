@@ -70,7 +70,7 @@ Public Class frmMailCSV
     End Sub
 
     Private Sub frmMailCSV_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        txtFrom.Text = Sähköposti.ToString
+        txtFrom.Text = Sähköposti
         txtTo.Text = ""
         ' For example, month 3 and year 2024 give "Kuukauden 3/2024 laskut".
         txtHeader.Text = "Kuukauden " & CSVkuu & "/" & CSVvuosi & " laskut"
